@@ -22,7 +22,7 @@ Public Class Accueil
 
     Private Sub Accueil_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        DataGridView_acc.Columns("Column1").Width = 1
+        DataGridView_acc.Columns("Column1").Width = DataGridView_acc.Columns("Column1").MinimumWidth
         DataGridView_acc.Columns("Column2").Width = 20
         DataGridView_acc.Columns("Column5").Width = 40
         DataGridView_acc.Columns("Column7").Width = 40

@@ -11,6 +11,6 @@ Public Class Form1
     Private Sub Ajouter_résident_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ajouter_résident.Click
         ' Default form instance: repeated clicks show the same modeless window, and this grid
         ' stays usable meanwhile.
-        Ajout_résident.Show()
+        Accueil.Show()
     End Sub
 End Class
