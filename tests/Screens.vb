@@ -14,8 +14,8 @@ Module Screens
         Return My.Forms.Accueil
     End Function
 
-    ''' <summary>Runs the action, clicks the reply button of the message box that it shows and
-    ''' returns that box's text, or Nothing when no box was shown.</summary>
+    ''' <summary>Runs the action, gives the reply to the message box that it shows and returns that
+    ''' box's text, or Nothing when no box was shown.</summary>
     Function Answer(ByVal reply As DialogResult, ByVal action As Action) As String
         Dim text As String = Nothing
         Dim timer As New Timer With {.Interval = 50}
@@ -26,7 +26,7 @@ Module Screens
                         timer.Stop()
                         text = box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
                             .First(Function(f) f.FieldType Is GetType(String)).GetValue(box)
-                        box.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = reply).PerformClick()
+                        box.DialogResult = reply
                     End If
                 Next
             End Sub

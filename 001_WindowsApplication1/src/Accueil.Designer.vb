@@ -302,6 +302,7 @@ Partial Class Accueil
         '
         'TPrénom
         '
+        Me.TPrénom.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.TPrénom.Location = New System.Drawing.Point(173, 119)
         Me.TPrénom.Multiline = True
         Me.TPrénom.Name = "TPrénom"
@@ -310,6 +311,7 @@ Partial Class Accueil
         '
         'Tnom
         '
+        Me.Tnom.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.Tnom.Location = New System.Drawing.Point(17, 118)
         Me.Tnom.Multiline = True
         Me.Tnom.Name = "Tnom"

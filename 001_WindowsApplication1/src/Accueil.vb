@@ -181,8 +181,8 @@ Public Class Accueil
     End Sub
 
     Private Sub Tnom_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tnom.TextChanged
-        ' Upper casing also converts text already present, so the grid always holds upper-case
-        ' names, and the search comparison is an exact match.
+        ' The designer sets upper casing from the start, so every letter typed is upper case, the
+        ' grid always holds upper-case names, and the search comparison is an exact match.
         Tnom.CharacterCasing = CharacterCasing.Upper
 
 
@@ -205,6 +205,7 @@ Public Class Accueil
                 Tnom.Text = DataGridView_acc.Rows(names.RowIndex).Cells(2).Value
                 TPrénom.Text = DataGridView_acc.Rows(names.RowIndex).Cells(3).Value
                 Combo_sexe.Text = DataGridView_acc.Rows(names.RowIndex).Cells(4).Value
+                DateTimePicker1.Text = DataGridView_acc.Rows(names.RowIndex).Cells(5).Value
                 Combo_etat.Text = DataGridView_acc.Rows(names.RowIndex).Cells(7).Value
                 Combo_Unit.Text = DataGridView_acc.Rows(names.RowIndex).Cells(8).Value
                 Textbox_Age.Text = DataGridView_acc.Rows(names.RowIndex).Cells(6).Value
@@ -291,12 +292,12 @@ Public Class Accueil
 
                     ' This box has only an OK button. The row is overwritten once it closes.
                     MsgBox("ce résident est déja crée , voulez vous enrégistrer les modifications?")
-                    ' Cells 0 and 5 (full name and birth date) keep their old values in this
-                    ' branch.
+                    DataGridView_acc.Rows(Ident.RowIndex).Cells(0).Value = Tnom.Text & " " & TPrénom.Text
                     DataGridView_acc.Rows(Ident.RowIndex).Cells(1).Value = Mat.Text
                     DataGridView_acc.Rows(Ident.RowIndex).Cells(2).Value = Tnom.Text
                     DataGridView_acc.Rows(Ident.RowIndex).Cells(3).Value = TPrénom.Text
                     DataGridView_acc.Rows(Ident.RowIndex).Cells(4).Value = Combo_sexe.Text
+                    DataGridView_acc.Rows(Ident.RowIndex).Cells(5).Value = DateTimePicker1.Text
                     DataGridView_acc.Rows(Ident.RowIndex).Cells(7).Value = Combo_etat.Text
                     DataGridView_acc.Rows(Ident.RowIndex).Cells(8).Value = Combo_Unit.Text
                     DataGridView_acc.Rows(Ident.RowIndex).Cells(6).Value = Textbox_Age.Text
@@ -333,9 +334,13 @@ Public Class Accueil
     End Sub
 
     Private Sub nvresid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nvresid.Click
-        ' The new id is the row count at click time. VALID then uses it to choose between update
-        ' and add.
-        Mat.Text = DataGridView_acc.Rows.Count
+        ' The new id is one more than the highest id in the grid, so no row holds it. VALID then
+        ' uses it to choose between update and add.
+        Dim id As Integer = 1
+        For Each user As DataGridViewRow In DataGridView_acc.Rows()
+            If Val(user.Cells(1).Value) >= id Then id = Val(user.Cells(1).Value) + 1
+        Next
+        Mat.Text = id
         Tnom.Enabled = True
         TPrénom.Enabled = True
         Combo_sexe.Enabled = True

@@ -154,6 +154,7 @@ Partial Class Création
         '
         'ComboBox_etat
         '
+        Me.ComboBox_etat.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.ComboBox_etat.Location = New System.Drawing.Point(22, 58)
         Me.ComboBox_etat.Name = "ComboBox_etat"
         Me.ComboBox_etat.Size = New System.Drawing.Size(141, 20)
@@ -161,6 +162,7 @@ Partial Class Création
         '
         'ComboBox_Unit
         '
+        Me.ComboBox_Unit.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.ComboBox_Unit.Location = New System.Drawing.Point(306, 58)
         Me.ComboBox_Unit.Name = "ComboBox_Unit"
         Me.ComboBox_Unit.Size = New System.Drawing.Size(141, 20)

@@ -29,6 +29,13 @@ Public Class Création
 L0:
     End Sub
 
+    Private Sub Supp_Unit_Click(sender As Object, e As EventArgs) Handles Supp_Unit.Click
+        On Error GoTo L0
+        DataGridView2.Rows.Remove(DataGridView2.CurrentRow)
+
+L0:
+    End Sub
+
 
     'BOUTON ENREGISTRER POUR LES DIFFERENTES UNITES:
 
