@@ -49,6 +49,7 @@ Public Class AccueilTests
         Assert.Equal({"DUPONT JEAN", "1", "DUPONT", "JEAN", "M", screen.DateTimePicker1.Text, "79 ans", "EHPAD", "ALZHEIMER"}, Row(0))
         Assert.Equal(born, Date.ParseExact(screen.DateTimePicker1.Text, "D", Nothing))
         Assert.Equal({"", "", ""}, {screen.Mat.Text, screen.Tnom.Text, screen.Combo_Unit.Text})
+        Assert.False(screen.Tnom.Enabled)
         Assert.Equal({"DUPONT JEAN"}, screen.Combo_Nom.Items.Cast(Of Object)())
     End Sub
 
@@ -71,7 +72,7 @@ Public Class AccueilTests
         screen.Tnom.Clear()
         Type(screen.Tnom, "durand")
         screen.DateTimePicker1.Value = #3/2/1960#
-        Assert.StartsWith("ce résident est déja crée", Answer(DialogResult.OK, AddressOf screen.VALID.PerformClick))
+        Assert.StartsWith("ce résident est déja crée", Answer(DialogResult.Yes, AddressOf screen.VALID.PerformClick))
         Dim cells = Row(0)
         Assert.Equal({"DURAND JEAN", "1", "DURAND", "JEAN", "M"}, cells.Take(5))
         Assert.Equal(#3/2/1960#, Date.ParseExact(cells(5), "D", Nothing))

@@ -290,8 +290,8 @@ Public Class Accueil
                 If Ident.Value = Mat.Text Then
                     Test = True
 
-                    ' This box has only an OK button. The row is overwritten once it closes.
-                    MsgBox("ce résident est déja crée , voulez vous enrégistrer les modifications?")
+                    ' Only Oui overwrites the row; Non leaves it as it was.
+                    If MsgBox("ce résident est déja crée , voulez vous enrégistrer les modifications?", vbYesNo) <> vbYes Then Exit For
                     DataGridView_acc.Rows(Ident.RowIndex).Cells(0).Value = Tnom.Text & " " & TPrénom.Text
                     DataGridView_acc.Rows(Ident.RowIndex).Cells(1).Value = Mat.Text
                     DataGridView_acc.Rows(Ident.RowIndex).Cells(2).Value = Tnom.Text
@@ -320,6 +320,12 @@ Public Class Accueil
                 Combo_etat.Text = ""
                 Combo_Unit.Text = ""
                 Textbox_Age.Text = ""
+                ' Locked again, as at Load, so the next resident starts with nvresid and gets an id.
+                Tnom.Enabled = False
+                TPrénom.Enabled = False
+                Combo_sexe.Enabled = False
+                Combo_etat.Enabled = False
+                Combo_Unit.Enabled = False
                 nvresid.Visible = True
                 Label8.Visible = True
                 Combo_Nom.Visible = True
