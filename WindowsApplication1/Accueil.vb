@@ -5,11 +5,6 @@
 ''' </summary>
 Public Class Accueil
 
-    Private _strToDate As Object
-    Private _intTostr As String
-    Private _yearsBetween As Object
-    Private _dateDiff As String
-
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         Dim reponse As Integer
@@ -40,43 +35,6 @@ Public Class Accueil
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-
-    Private Property StrToDate(ByVal [Date] As Object) As Object
-        Get
-            Return _strToDate
-        End Get
-        Set(ByVal value As Object)
-            _strToDate = value
-        End Set
-    End Property
-
-    Private Property IntTostr(ByVal valeur As Object) As String
-        Get
-            Return _intTostr
-        End Get
-        Set(ByVal value As String)
-            _intTostr = value
-        End Set
-    End Property
-
-
-    Private Property YearsBetween(ByVal startDate As Date, ByVal endDate As Object) As Object
-        Get
-            Return _yearsBetween
-        End Get
-        Set(ByVal value As Object)
-            _yearsBetween = value
-        End Set
-    End Property
-
-    Private Property DateDiff(ByVal interval As DateInterval, ByVal date1 As Date, ByVal date2 As String) As String
-        Get
-            Return _dateDiff
-        End Get
-        Set(ByVal value As String)
-            _dateDiff = value
-        End Set
-    End Property
 
     Private Sub VALID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
