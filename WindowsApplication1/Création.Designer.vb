@@ -35,8 +35,8 @@ Partial Class Création
         Me.DataGridView2 = New System.Windows.Forms.DataGridView()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.ComboBox_etat = New System.Windows.Forms.TextBox()
-        Me.ComboBox_Unit = New System.Windows.Forms.TextBox()
+        Me.TextBox_etat = New System.Windows.Forms.TextBox()
+        Me.TextBox_Unit = New System.Windows.Forms.TextBox()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -152,29 +152,29 @@ Partial Class Création
         Me.Label3.TabIndex = 24
         Me.Label3.Text = "AJOUT UNITEE"
         '
-        'ComboBox_etat
+        'TextBox_etat
         '
-        Me.ComboBox_etat.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.ComboBox_etat.Location = New System.Drawing.Point(22, 58)
-        Me.ComboBox_etat.Name = "ComboBox_etat"
-        Me.ComboBox_etat.Size = New System.Drawing.Size(141, 20)
-        Me.ComboBox_etat.TabIndex = 25
+        Me.TextBox_etat.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.TextBox_etat.Location = New System.Drawing.Point(22, 58)
+        Me.TextBox_etat.Name = "TextBox_etat"
+        Me.TextBox_etat.Size = New System.Drawing.Size(141, 20)
+        Me.TextBox_etat.TabIndex = 25
         '
-        'ComboBox_Unit
+        'TextBox_Unit
         '
-        Me.ComboBox_Unit.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.ComboBox_Unit.Location = New System.Drawing.Point(306, 58)
-        Me.ComboBox_Unit.Name = "ComboBox_Unit"
-        Me.ComboBox_Unit.Size = New System.Drawing.Size(141, 20)
-        Me.ComboBox_Unit.TabIndex = 26
+        Me.TextBox_Unit.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.TextBox_Unit.Location = New System.Drawing.Point(306, 58)
+        Me.TextBox_Unit.Name = "TextBox_Unit"
+        Me.TextBox_Unit.Size = New System.Drawing.Size(141, 20)
+        Me.TextBox_Unit.TabIndex = 26
         '
         'Création
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(486, 355)
-        Me.Controls.Add(Me.ComboBox_Unit)
-        Me.Controls.Add(Me.ComboBox_etat)
+        Me.Controls.Add(Me.TextBox_Unit)
+        Me.Controls.Add(Me.TextBox_etat)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.Enreg_Unit)
@@ -207,6 +207,6 @@ Partial Class Création
     Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents ComboBox_etat As System.Windows.Forms.TextBox
-    Friend WithEvents ComboBox_Unit As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_etat As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Unit As System.Windows.Forms.TextBox
 End Class

@@ -9,11 +9,11 @@ Public Class Création
     Private Sub Enreg_etat_Click(sender As Object, e As EventArgs) Handles Enreg_etat.Click
 
         ' Only an exactly empty box is refused; spaces or a duplicate name are added.
-        If ComboBox_etat.Text = "" Then
+        If TextBox_etat.Text = "" Then
             MsgBox("Veuillez renseigner un établissement")
         Else
-            DataGridView1.Rows.Add(ComboBox_etat.Text)
-            ComboBox_etat.Text = "" '<--ON VERIFIE SI LA CASE EST VIDE OU PAS
+            DataGridView1.Rows.Add(TextBox_etat.Text)
+            TextBox_etat.Text = "" '<--ON VERIFIE SI LA CASE EST VIDE OU PAS
 
         End If
 
@@ -44,11 +44,11 @@ L0:
     End Sub
 
     Private Sub Enreg_Unit_Click(sender As Object, e As EventArgs) Handles Enreg_Unit.Click
-        If ComboBox_Unit.Text = "" Then
+        If TextBox_Unit.Text = "" Then
             MsgBox("Veuillez renseigner une unitée")
         Else
-            DataGridView2.Rows.Add(ComboBox_Unit.Text)
-            ComboBox_Unit.Text = "" 'ON VERIFIE SI LA CASE EST VIDE OU PAS
+            DataGridView2.Rows.Add(TextBox_Unit.Text)
+            TextBox_Unit.Text = "" 'ON VERIFIE SI LA CASE EST VIDE OU PAS
         End If
     End Sub
 
@@ -59,13 +59,13 @@ L0:
 
     End Sub
 
-    Private Sub ComboBox_etat_TextChanged(sender As Object, e As EventArgs) Handles ComboBox_etat.TextChanged
+    Private Sub TextBox_etat_TextChanged(sender As Object, e As EventArgs) Handles TextBox_etat.TextChanged
         ' Casing stays upper once set, so it also holds after the box is cleared.
-        ComboBox_etat.CharacterCasing = CharacterCasing.Upper
+        TextBox_etat.CharacterCasing = CharacterCasing.Upper
     End Sub
 
-    Private Sub ComboBox_Unit_TextChanged(sender As Object, e As EventArgs) Handles ComboBox_Unit.TextChanged
-        ComboBox_Unit.CharacterCasing = CharacterCasing.Upper
+    Private Sub TextBox_Unit_TextChanged(sender As Object, e As EventArgs) Handles TextBox_Unit.TextChanged
+        TextBox_Unit.CharacterCasing = CharacterCasing.Upper
     End Sub
 
   

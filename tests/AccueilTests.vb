@@ -118,9 +118,9 @@ Public Class AccueilTests
         screen.Create.PerformClick()
         Dim structures = My.Forms.Création
         Assert.True(structures.Visible)
-        Type(structures.ComboBox_etat, "ehpad nord")
+        Type(structures.TextBox_etat, "ehpad nord")
         structures.Enreg_etat.PerformClick()
-        Type(structures.ComboBox_Unit, "alzheimer")
+        Type(structures.TextBox_Unit, "alzheimer")
         structures.Enreg_Unit.PerformClick()
         screen.ANNUL.PerformClick()
         Assert.Equal({"EHPAD NORD"}, screen.Combo_etat.Items.Cast(Of Object)())

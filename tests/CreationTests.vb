@@ -26,19 +26,19 @@ Public Class CreationTests
 
     <Fact>
     Sub EtablissementsAreAddedAndRemoved()
-        CheckList(structures.ComboBox_etat, structures.Enreg_etat, structures.Supp_etat, structures.DataGridView1, "Veuillez renseigner un établissement")
+        CheckList(structures.TextBox_etat, structures.Enreg_etat, structures.Supp_etat, structures.DataGridView1, "Veuillez renseigner un établissement")
     End Sub
 
     <Fact>
     Sub UnitesAreAddedAndRemoved()
-        CheckList(structures.ComboBox_Unit, structures.Enreg_Unit, structures.Supp_Unit, structures.DataGridView2, "Veuillez renseigner une unitée")
+        CheckList(structures.TextBox_Unit, structures.Enreg_Unit, structures.Supp_Unit, structures.DataGridView2, "Veuillez renseigner une unitée")
     End Sub
 
     <Fact>
     Sub QuitterHidesTheScreenKeepingBothLists()
-        Type(structures.ComboBox_etat, "nord")
+        Type(structures.TextBox_etat, "nord")
         structures.Enreg_etat.PerformClick()
-        Type(structures.ComboBox_Unit, "alzheimer")
+        Type(structures.TextBox_Unit, "alzheimer")
         structures.Enreg_Unit.PerformClick()
         structures.Button3.PerformClick()
         Assert.False(structures.Visible)
