@@ -64,12 +64,12 @@ Public Class Accueil
         End If
 
         MAJ_Nom()
-        MAJour()
-        MAJoure()
+        MAJ_Etat()
+        MAJ_Unit()
 
     End Sub
 
-    Private Sub MAJour()
+    Private Sub MAJ_Etat()
         On Error Resume Next
         Combo_etat.Items.Clear()
         ' Every cell of every row becomes an item, so each column of the structures grid feeds the
@@ -82,9 +82,9 @@ Public Class Accueil
     End Sub
 
     ''' <summary>
-    ''' Same as MAJour, for units from the second structures grid.
+    ''' Same as MAJ_Etat, for units from the second structures grid.
     ''' </summary>
-    Private Sub MAJoure()
+    Private Sub MAJ_Unit()
         On Error Resume Next
         Combo_Unit.Items.Clear()
         For Each user As DataGridViewRow In Création.DataGridView2.Rows()
@@ -98,8 +98,8 @@ Public Class Accueil
 
     Private Sub Ajout_résident_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MAJ_Nom()
-        MAJour()
-        MAJoure()
+        MAJ_Etat()
+        MAJ_Unit()
 
         nvresid.Visible = True
         Combo_sexe.DropDownHeight = 60
@@ -123,7 +123,7 @@ Public Class Accueil
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Create.Click
+    Private Sub Create_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Create.Click
         Création.Show()
 
     End Sub
@@ -171,8 +171,8 @@ Public Class Accueil
             End If
         Next
         MAJ_Nom()
-        MAJour()
-        MAJoure()
+        MAJ_Etat()
+        MAJ_Unit()
 
         nvresid.Visible = True
         Tnom.Enabled = True
@@ -189,8 +189,8 @@ Public Class Accueil
     Private Sub ANNUL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ANNUL.Click
 
         MAJ_Nom()
-        MAJour()
-        MAJoure()
+        MAJ_Etat()
+        MAJ_Unit()
 
 
         nvresid.Visible = False
@@ -293,8 +293,8 @@ Public Class Accueil
         End If
 
         MAJ_Nom()
-        MAJour()
-        MAJoure()
+        MAJ_Etat()
+        MAJ_Unit()
     End Sub
 
     Private Sub nvresid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nvresid.Click
